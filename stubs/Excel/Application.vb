@@ -6,7 +6,6 @@ Imports System.Runtime.InteropServices
 Public Class Application
 
     Private ReadOnly macros As New List(Of String)
-    Private shown As Boolean
 
     Public ReadOnly Property Workbooks As New Workbooks
 
@@ -16,12 +15,8 @@ Public Class Application
     End Sub
 
     ' Set to True, prints each open workbook's file name, the macros run and the cells written.
-    Public Property Visible As Boolean
-        Get
-            Return shown
-        End Get
+    Public WriteOnly Property Visible As Boolean
         Set(ByVal value As Boolean)
-            shown = value
             If Not value Then Return
             For Each book As Workbook In Workbooks.Opened
                 Console.WriteLine("Workbook " & book.Name)

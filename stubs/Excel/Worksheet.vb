@@ -4,12 +4,7 @@ Public Class Worksheet
 
     Private ReadOnly values As New Dictionary(Of Tuple(Of Integer, Integer), Object)
 
-    Public Property Cells(ByVal row As Integer, ByVal column As Integer) As Object
-        Get
-            Dim value As Object = Nothing
-            values.TryGetValue(Tuple.Create(row, column), value)
-            Return value
-        End Get
+    Public WriteOnly Property Cells(ByVal row As Integer, ByVal column As Integer) As Object
         Set(ByVal value As Object)
             values(Tuple.Create(row, column)) = value
         End Set
