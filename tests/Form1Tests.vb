@@ -66,11 +66,12 @@ Public Class Form1Tests
         Using form As New Form1()
             Dim category As Control = Box(form, tab & "Daibunrui_ComboBox2")
             Dim retention As Control = Box(form, tab & "HozonNen_TextBox18")
+            Dim entry As Control = Box(form, tab & name)
             category.Text = "設計"
-            Box(form, tab & name).Text = "abc"
+            entry.Text = "abc"
             category.Text = "経理管理"
             Assert.Equal("10", retention.Text)
-            Box(form, tab & name).Text = ""
+            entry.Text = ""
             Assert.Equal("5", retention.Text)
         End Using
     End Sub
@@ -114,15 +115,16 @@ Public Class Form1Tests
             Dim retention As Control = Box(form, tab & "HozonNen_TextBox18")
             Dim disposal As Control = Box(form, tab & "Haikiyotei_TextBox19")
             Dim secret As Control = Box(form, tab & "Motidasi_TextBox22")
+            Dim entry As Control = Box(form, tab & name)
             Box(form, tab & "Daibunrui_ComboBox2").Text = "設計"
-            Box(form, tab & name).Text = "議事録"
+            entry.Text = "議事録"
             Assert.Equal("10", retention.Text)
             Assert.Equal("", secret.Text)
-            Box(form, tab & name).Text = "受注記録"
+            entry.Text = "受注記録"
             Assert.Equal("秘", secret.Text)
             Assert.Equal("10", retention.Text)
             Assert.Equal((year + 10).ToString(), disposal.Text)
-            Box(form, tab & name).Text = permanent & "資料"
+            entry.Text = permanent & "資料"
             Assert.Equal("永", retention.Text)
             Assert.Equal("秘", secret.Text)
             Assert.Equal("", disposal.Text)
