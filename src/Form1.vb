@@ -602,6 +602,7 @@ Public Class Form1
         ' Integer.Parse throws.
         Dim tamp As String = Date.Now.ToString().Trim().Substring(0, 4)     '西暦下１位～４位の取得
         Dim dtDate As Integer = Integer.Parse(tamp)
+        Dim number As Integer
 
         '保存年限が"永"と入力された時
         If word_N = "永" Then
@@ -615,16 +616,15 @@ Public Class Form1
             Haikiyotei_TextBox19.Text = String.Empty
 
             '半角数字の存在チェック
-        ElseIf IntegerChecker(word_N) Then
-            Dim number As Integer
-            number = Integer.Parse(word_N)
+        ElseIf IntegerChecker(word_N) AndAlso Integer.TryParse(word_N, number) Then
             ' word_N is a String, and VB's + with an Integer operand adds numerically rather than
             ' concatenating. With "10" entered in current year Y, the box gets Y + 10.
             Haikiyotei_TextBox19.Text = (word_N + dtDate).ToString()
 
             '半角数字以外の場合
         Else
-            ' Anything else, such as full-width digits or mixed text, blanks the disposal year.
+            ' Anything else, such as full-width digits, mixed text or more digits than an Integer
+            ' holds, blanks the disposal year.
             Haikiyotei_TextBox19.Text = String.Empty
         End If
     End Sub
@@ -639,6 +639,7 @@ Public Class Form1
         Dim tamp As String = Date.Now.ToString().Trim().Substring(0, 4)     '西暦下１位～４位の取得
         ' Same year rule and branches as tab 1.
         Dim dtDate As Integer = Integer.Parse(tamp)
+        Dim number As Integer
 
         '保存年限が"永"と入力された時
         If word_N = "永" Then
@@ -650,9 +651,7 @@ Public Class Form1
             Tab2_Haikiyotei_TextBox19.Text = String.Empty
 
             '半角数字の存在チェック
-        ElseIf IntegerChecker(word_N) Then
-            Dim number As Integer
-            number = Integer.Parse(word_N)
+        ElseIf IntegerChecker(word_N) AndAlso Integer.TryParse(word_N, number) Then
             Tab2_Haikiyotei_TextBox19.Text = (word_N + dtDate).ToString()
 
             '半角数字以外の場合

@@ -96,6 +96,9 @@ Public Class Form1Tests
             Assert.Equal("", disposal.Text)
             Assert.Equal("秘", secret.Text)
             retention.Text = "3"
+            retention.Text = "99999999999"
+            Assert.Equal("", disposal.Text)
+            retention.Text = "3"
             retention.Text = ""
             Assert.Equal("", disposal.Text)
             Assert.Equal("", secret.Text)
