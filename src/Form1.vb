@@ -115,22 +115,23 @@ Public Class Form1
                 '指定したファイルをオブジェクトとして開く
                 '************************************************************
                 objApp = CreateObject("Excel.Application")
-                ' Each confirmed click starts a separate Excel instance and opens the template in
-                ' it.
-                objBook = objApp.Workbooks.Open(stfPath)
-                ' Both spines are on the first worksheet. Tab 2 uses the same rows as tab 1,
-                ' shifted 11 columns right (column 8 becomes 19, 5 becomes 16, 7 becomes 18).
-                xlsheet = CType(objBook.Worksheets(1), Excel.Worksheet)
-                '************************************************************
-                'ログファイルに記録するマクロ名の取得及び書式設定
-                '************************************************************
-                strMacroName = GetMacroName()
-                tabMacName = Tab2_GetMacroName()
-                '****************************************************
-                'エクセルテンプレートファイルの表示及びデータの書き込み
-                'ラジオボタンの入力によるデータの書き込み
-                '****************************************************
                 Try
+                    ' Each confirmed click starts a separate Excel instance and opens the template
+                    ' in it. A template that fails to open goes to the catch below like any other
+                    ' failure.
+                    objBook = objApp.Workbooks.Open(stfPath)
+                    ' Both spines are on the first worksheet. Tab 2 uses the same rows as tab 1,
+                    ' shifted 11 columns right (column 8 becomes 19, 5 becomes 16, 7 becomes 18).
+                    xlsheet = CType(objBook.Worksheets(1), Excel.Worksheet)
+                    '************************************************************
+                    'ログファイルに記録するマクロ名の取得及び書式設定
+                    '************************************************************
+                    strMacroName = GetMacroName()
+                    tabMacName = Tab2_GetMacroName()
+                    '****************************************************
+                    'エクセルテンプレートファイルの表示及びデータの書き込み
+                    'ラジオボタンの入力によるデータの書き込み
+                    '****************************************************
                     ' The colour macros run before the cells are filled, so any value a macro puts
                     ' in those cells is replaced by the form text. Each named macro must exist in
                     ' the template, or Run throws and the catch below shuts Excel.
@@ -144,13 +145,23 @@ Public Class Form1
                 Catch ex As Exception
 
                     MessageBox.Show(ex.Message & vbCrLf & ex.StackTrace)
-                    ' On any failure the hidden instance is quit first. Then the sheet, book and
-                    ' application references are released, child before parent.
+                    ' On any failure the hidden instance is quit.
                     objApp.Quit()
-                    System.Runtime.InteropServices.Marshal.ReleaseComObject(xlsheet)
-                    System.Runtime.InteropServices.Marshal.ReleaseComObject(objBook)
+                Finally
+                    ' Either way the sheet, book and application references are released, child
+                    ' before parent, so that a shown Excel ends when the user closes it. A sheet or
+                    ' book that was never opened, or an object that is not a COM object, has
+                    ' nothing to release.
+                    If xlsheet IsNot Nothing AndAlso System.Runtime.InteropServices.Marshal.IsComObject(xlsheet) Then
+                        System.Runtime.InteropServices.Marshal.ReleaseComObject(xlsheet)
+                    End If
+                    If objBook IsNot Nothing AndAlso System.Runtime.InteropServices.Marshal.IsComObject(objBook) Then
+                        System.Runtime.InteropServices.Marshal.ReleaseComObject(objBook)
+                    End If
 
-                    System.Runtime.InteropServices.Marshal.ReleaseComObject(objApp)
+                    If System.Runtime.InteropServices.Marshal.IsComObject(objApp) Then
+                        System.Runtime.InteropServices.Marshal.ReleaseComObject(objApp)
+                    End If
                     objApp = Nothing
 
                 End Try

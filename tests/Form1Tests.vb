@@ -13,19 +13,21 @@ Public Class Form1Tests
         Return form.Controls.Find(name, True)(0)
     End Function
 
-    ' Shows the form, clicks the button and answers every message box it opens; returns what the
-    ' Excel stand-in printed, and the boxes' messages in texts.
+    ' Shows the form, clicks the button and answers the first message box it opens with answer and
+    ' any later one with OK; returns what the Excel stand-in printed, and the boxes' messages in texts.
     Private Shared Function Click(ByVal form As Form1, ByVal button As Button, ByVal answer As DialogResult,
                                   Optional ByVal texts As List(Of String) = Nothing) As String
         Dim output As New StringWriter()
         Dim standard As TextWriter = Console.Out
+        Dim answered As Integer = 0
         Using timer As New Timer With {.Interval = 50}
             AddHandler timer.Tick,
                 Sub()
                     For Each shown As Form In Application.OpenForms.Cast(Of Form).ToList()
                         If shown IsNot form AndAlso shown.DialogResult = DialogResult.None Then
                             texts?.Add(CStr(shown.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(shown)))
-                            shown.DialogResult = answer
+                            shown.DialogResult = If(answered = 0, answer, DialogResult.OK)
+                            answered += 1
                         End If
                     Next
                 End Sub
@@ -201,20 +203,28 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub DecideWithoutTemplateNamesTheMissingPath()
+    Public Sub DecideWithoutAnOpenableTemplateShowsTheErrorAndGoesOn()
         Dim started As String = Environment.CurrentDirectory
-        Dim empty As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        Dim folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        Dim template As String = Path.Combine(folder, "エクセルテンプレートファイル.xls")
         Using form As New Form1()
-            Dim texts As New List(Of String)
-            Environment.CurrentDirectory = empty
+            Dim missing As New List(Of String)
+            Dim unopenable As New List(Of String)
+            Environment.CurrentDirectory = folder
             Try
-                Assert.Equal("", Click(form, form.OK_Button, DialogResult.Yes, texts))
+                Assert.Equal("", Click(form, form.OK_Button, DialogResult.Yes, missing))
+                ' A link to a file that is gone: the template is there by name but can't be opened.
+                Process.Start("ln", "-s gone.xls """ & template & """").WaitForExit()
+                Assert.Equal("", Click(form, form.OK_Button, DialogResult.Yes, unopenable))
             Finally
                 Environment.CurrentDirectory = started
-                Directory.Delete(empty)
+                Directory.Delete(folder, True)
             End Try
-            Assert.Equal(2, texts.Count)
-            Assert.StartsWith(empty & "\エクセルテンプレートファイル.xls" & vbCrLf, texts(1))
+            Assert.Equal(2, missing.Count)
+            Assert.StartsWith(folder & "\エクセルテンプレートファイル.xls" & vbCrLf, missing(1))
+            Assert.Equal(3, unopenable.Count)
+            Assert.StartsWith("エクセルテンプレートファイルは実行中です。", unopenable(1))
+            Assert.Contains(template, unopenable(2))
         End Using
     End Sub
 
