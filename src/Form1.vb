@@ -518,7 +518,7 @@ Public Class Form1
 
         '現在時刻の取得
         Dim dtDate As Integer
-        Dim tamp As String = Date.Now.ToString().Trim().Substring(0, 4)     '西暦下１位～４位の取得
+        Dim tamp As String = Date.Now.Year.ToString()     '西暦下１位～４位の取得
 
         dtDate = Integer.Parse(tamp)
         '************************************************************
@@ -576,7 +576,7 @@ Public Class Form1
 
         '現在時刻の取得
         Dim dtDate As Integer
-        Dim tamp As String = Date.Now.ToString().Trim().Substring(0, 4)     '西暦下１位～４位の取得
+        Dim tamp As String = Date.Now.Year.ToString()     '西暦下１位～４位の取得
 
         dtDate = Integer.Parse(tamp)
         '************************************************************
@@ -608,10 +608,8 @@ Public Class Form1
         '保存年限の年数を現在の西暦に加算する処理
         '現在時刻の取得
         Dim word_N = HozonNen_TextBox18.Text       '保存年限１項目格納
-        ' Takes the first four characters of the current-culture date-time text, so the culture's
-        ' format must begin with a four-digit year, as the Japanese one does. Otherwise
-        ' Integer.Parse throws.
-        Dim tamp As String = Date.Now.ToString().Trim().Substring(0, 4)     '西暦下１位～４位の取得
+        ' The calendar year of the current date, whatever the culture's date format.
+        Dim tamp As String = Date.Now.Year.ToString()     '西暦下１位～４位の取得
         Dim dtDate As Integer = Integer.Parse(tamp)
         Dim number As Integer
 
@@ -647,7 +645,7 @@ Public Class Form1
         '保存年限の年数を現在の西暦に加算する処理
         '現在時刻の取得
         Dim word_N = Tab2_HozonNen_TextBox18.Text       '保存年限１項目格納
-        Dim tamp As String = Date.Now.ToString().Trim().Substring(0, 4)     '西暦下１位～４位の取得
+        Dim tamp As String = Date.Now.Year.ToString()     '西暦下１位～４位の取得
         ' Same year rule and branches as tab 1.
         Dim dtDate As Integer = Integer.Parse(tamp)
         Dim number As Integer

@@ -1,3 +1,4 @@
+Imports System.Globalization
 Imports System.IO
 Imports System.Reflection
 Imports Xunit
@@ -88,7 +89,14 @@ Public Class Form1Tests
             Dim retention As Control = Box(form, tab & "HozonNen_TextBox18")
             Dim disposal As Control = Box(form, tab & "Haikiyotei_TextBox19")
             Dim secret As Control = Box(form, tab & "Motidasi_TextBox22")
-            retention.Text = "3"
+            Dim culture As CultureInfo = CultureInfo.CurrentCulture
+            ' The invariant culture's date text begins with the month, not the year.
+            CultureInfo.CurrentCulture = CultureInfo.InvariantCulture
+            Try
+                retention.Text = "3"
+            Finally
+                CultureInfo.CurrentCulture = culture
+            End Try
             Assert.Equal((year + 3).ToString(), disposal.Text)
             retention.Text = "永"
             Assert.Equal("", disposal.Text)
