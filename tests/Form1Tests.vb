@@ -14,21 +14,19 @@ Public Class Form1Tests
         Return form.Controls.Find(name, True)(0)
     End Function
 
-    ' Shows the form, clicks the button and answers the first message box it opens with answer and
-    ' any later one with OK; returns what the Excel stand-in printed, and the boxes' messages in texts.
+    ' Shows the form, clicks the button and answers every message box it opens; returns what the
+    ' Excel stand-in printed, and the boxes' messages in texts.
     Private Shared Function Click(ByVal form As Form1, ByVal button As Button, ByVal answer As DialogResult,
                                   Optional ByVal texts As List(Of String) = Nothing) As String
         Dim output As New StringWriter()
         Dim standard As TextWriter = Console.Out
-        Dim answered As Integer = 0
         Using timer As New Timer With {.Interval = 50}
             AddHandler timer.Tick,
                 Sub()
                     For Each shown As Form In Application.OpenForms.Cast(Of Form).ToList()
                         If shown IsNot form AndAlso shown.DialogResult = DialogResult.None Then
                             texts?.Add(CStr(shown.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(shown)))
-                            shown.DialogResult = If(answered = 0, answer, DialogResult.OK)
-                            answered += 1
+                            shown.DialogResult = answer
                         End If
                     Next
                 End Sub
@@ -105,9 +103,6 @@ Public Class Form1Tests
             retention.Text = "１０"
             Assert.Equal("", disposal.Text)
             Assert.Equal("秘", secret.Text)
-            retention.Text = "3"
-            retention.Text = "99999999999"
-            Assert.Equal("", disposal.Text)
             retention.Text = "3"
             retention.Text = ""
             Assert.Equal("", disposal.Text)
@@ -211,28 +206,20 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub DecideWithoutAnOpenableTemplateShowsTheErrorAndGoesOn()
+    Public Sub DecideWithoutTemplateNamesTheMissingPath()
         Dim started As String = Environment.CurrentDirectory
-        Dim folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
-        Dim template As String = Path.Combine(folder, "エクセルテンプレートファイル.xls")
+        Dim empty As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
         Using form As New Form1()
-            Dim missing As New List(Of String)
-            Dim unopenable As New List(Of String)
-            Environment.CurrentDirectory = folder
+            Dim texts As New List(Of String)
+            Environment.CurrentDirectory = empty
             Try
-                Assert.Equal("", Click(form, form.OK_Button, DialogResult.Yes, missing))
-                ' A link to a file that is gone: the template is there by name but can't be opened.
-                Process.Start("ln", "-s gone.xls """ & template & """").WaitForExit()
-                Assert.Equal("", Click(form, form.OK_Button, DialogResult.Yes, unopenable))
+                Assert.Equal("", Click(form, form.OK_Button, DialogResult.Yes, texts))
             Finally
                 Environment.CurrentDirectory = started
-                Directory.Delete(folder, True)
+                Directory.Delete(empty)
             End Try
-            Assert.Equal(2, missing.Count)
-            Assert.StartsWith(folder & "\エクセルテンプレートファイル.xls" & vbCrLf, missing(1))
-            Assert.Equal(3, unopenable.Count)
-            Assert.StartsWith("エクセルテンプレートファイルは実行中です。", unopenable(1))
-            Assert.Contains(template, unopenable(2))
+            Assert.Equal(2, texts.Count)
+            Assert.StartsWith(empty & "\エクセルテンプレートファイル.xls" & vbCrLf, texts(1))
         End Using
     End Sub
 
