@@ -48,7 +48,6 @@ Public Class Form1
             'ローカル変数の宣言
             '************************************************************
             Dim strMacroName As String      'マクロ名称取得変数
-            Dim strmessage As String        'エクセルファイル読込み成否判定メッセージ
             Dim strfileName As String       '本来存在するファイル名称
             Dim stPath As String            'カレントファイル格納場所パス
             Dim stfPath As String           'ファイルパス
@@ -496,7 +495,6 @@ Public Class Form1
         ' (lngSum = 0). Any text there leaves retention as it is, so a keyword-derived "永" or a
         ' hand-typed value is not overwritten.
         Dim strDainrui As String        '大分類項目格納変数
-        Dim strHozonNen As String       '保存年限項目格納変数
         Dim strBunsyo As String         '文書種類項目格納変数
         Dim lngSum As Integer           '項目（大）合計文字数格納
         Dim number As Integer           '年数格納
@@ -506,8 +504,7 @@ Public Class Form1
         '大分類コンボボックスの入力データを格納
         strDainrui = Daibunrui_ComboBox2.Text
 
-        '保存年限、文書種類、項目(大)１項目～３項目の各項目を格納
-        strHozonNen = HozonNen_TextBox18.Text
+        '文書種類、項目(大)１項目～３項目の各項目を格納
         strBunsyo = Bunsyo_TextBox3.Text
         word_L1 = Koumoku_L_TextBox4.Text
         word_L2 = Koumoku_L_TextBox5.Text
@@ -516,11 +513,6 @@ Public Class Form1
         '文書種類・項目(大)の合計文字数を計算
         lngSum = strBunsyo.Length + word_L1.Length + word_L2.Length + word_L3.Length
 
-        '現在時刻の取得
-        Dim dtDate As Integer
-        Dim tamp As String = Date.Now.Year.ToString()     '西暦下１位～４位の取得
-
-        dtDate = Integer.Parse(tamp)
         '************************************************************
         '大分類コンボボックス部分から出力される年数設定
         '************************************************************
@@ -554,7 +546,6 @@ Public Class Form1
     Private Sub Tab2_Daibunrui_Changed()
 
         Dim strDainrui As String        '大分類項目格納変数
-        Dim strHozonNen As String       '保存年限項目格納変数
         Dim strBunsyo As String         '文書種類項目格納変数
         Dim lngSum As Integer           '項目（大）合計文字数格納
         Dim number As Integer           '年数格納
@@ -564,8 +555,7 @@ Public Class Form1
         '大分類コンボボックスの入力データを格納
         strDainrui = Tab2_Daibunrui_ComboBox2.Text
 
-        '保存年限、文書種類、項目(大)１項目～３項目の各項目を格納
-        strHozonNen = Tab2_HozonNen_TextBox18.Text
+        '文書種類、項目(大)１項目～３項目の各項目を格納
         strBunsyo = Tab2_Bunsyo_TextBox3.Text
         word_L1 = Tab2_Koumoku_L_TextBox4.Text
         word_L2 = Tab2_Koumoku_L_TextBox5.Text
@@ -574,11 +564,6 @@ Public Class Form1
         '文書種類・項目(大)の合計文字数を計算
         lngSum = strBunsyo.Length + word_L1.Length + word_L2.Length + word_L3.Length
 
-        '現在時刻の取得
-        Dim dtDate As Integer
-        Dim tamp As String = Date.Now.Year.ToString()     '西暦下１位～４位の取得
-
-        dtDate = Integer.Parse(tamp)
         '************************************************************
         '大分類コンボボックス部分から出力される年数設定
         '************************************************************
@@ -682,8 +667,6 @@ Public Class Form1
         ' before the loop.
         Dim Len2 As Integer = System.Text.Encoding.Default.GetByteCount(str)
 
-        Dim Len1 As Integer
-        Len1 = 0
         If Len2 = str.Length() Then
 
             ' An empty string skips the loop and returns False, because checker starts as False.
