@@ -594,8 +594,7 @@ Public Class Form1
         '現在時刻の取得
         Dim word_N = HozonNen_TextBox18.Text       '保存年限１項目格納
         ' The calendar year of the current date, whatever the culture's date format.
-        Dim tamp As String = Date.Now.Year.ToString()     '西暦下１位～４位の取得
-        Dim dtDate As Integer = Integer.Parse(tamp)
+        Dim currentYear As Integer = Date.Now.Year     '西暦の取得
         Dim number As Integer
 
         '保存年限が"永"と入力された時
@@ -613,7 +612,7 @@ Public Class Form1
         ElseIf IntegerChecker(word_N) AndAlso Integer.TryParse(word_N, number) Then
             ' word_N is a String, and VB's + with an Integer operand adds numerically rather than
             ' concatenating. With "10" entered in current year Y, the box gets Y + 10.
-            Haikiyotei_TextBox19.Text = (word_N + dtDate).ToString()
+            Haikiyotei_TextBox19.Text = (word_N + currentYear).ToString()
 
             '半角数字以外の場合
         Else
@@ -630,9 +629,8 @@ Public Class Form1
         '保存年限の年数を現在の西暦に加算する処理
         '現在時刻の取得
         Dim word_N = Tab2_HozonNen_TextBox18.Text       '保存年限１項目格納
-        Dim tamp As String = Date.Now.Year.ToString()     '西暦下１位～４位の取得
         ' Same year rule and branches as tab 1.
-        Dim dtDate As Integer = Integer.Parse(tamp)
+        Dim currentYear As Integer = Date.Now.Year     '西暦の取得
         Dim number As Integer
 
         '保存年限が"永"と入力された時
@@ -646,7 +644,7 @@ Public Class Form1
 
             '半角数字の存在チェック
         ElseIf IntegerChecker(word_N) AndAlso Integer.TryParse(word_N, number) Then
-            Tab2_Haikiyotei_TextBox19.Text = (word_N + dtDate).ToString()
+            Tab2_Haikiyotei_TextBox19.Text = (word_N + currentYear).ToString()
 
             '半角数字以外の場合
         Else
