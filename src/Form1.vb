@@ -478,7 +478,7 @@ Public Class Form1
     '*********************************************************
     '2枚目－大分類：コンボボックスにテキスト変更があった場合に実行
     '*********************************************************
-    Private Sub Tab2_Dibunrui_ComboBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tab2_Daibunrui_ComboBox2.TextChanged
+    Private Sub Tab2_Daibunrui_ComboBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tab2_Daibunrui_ComboBox2.TextChanged
         Try
             Call Tab2_Daibunrui_Changed()
         Catch ex As Exception
@@ -770,7 +770,7 @@ Public Class Form1
     '*********************************************************************
     '項目(大)第３項目にテキスト変更があった場合に実行
     '*********************************************************************
-    Private Sub Koumoku_L_TextBox6_TextChnged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Koumoku_L_TextBox6.TextChanged
+    Private Sub Koumoku_L_TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Koumoku_L_TextBox6.TextChanged
         '項目データのキーワードチェック
         Dim file_str As String = Koumoku_L_TextBox6.Text       '入力テキスト格納変数
         If file_str.Length = 0 Then
