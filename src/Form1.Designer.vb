@@ -43,7 +43,7 @@ Partial Class Form1
         Me.TabControl1 = New System.Windows.Forms.TabControl()
         Me.TabPage1 = New System.Windows.Forms.TabPage()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
-        Me.Gley_RadioButton = New System.Windows.Forms.RadioButton()
+        Me.Grey_RadioButton = New System.Windows.Forms.RadioButton()
         Me.Green_RadioButton = New System.Windows.Forms.RadioButton()
         Me.Yellow_RadioButton = New System.Windows.Forms.RadioButton()
         Me.Blue_RadioButton = New System.Windows.Forms.RadioButton()
@@ -89,7 +89,7 @@ Partial Class Form1
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.TabPage2 = New System.Windows.Forms.TabPage()
         Me.GroupBox4 = New System.Windows.Forms.GroupBox()
-        Me.Tab2_Glay_RadioButton = New System.Windows.Forms.RadioButton()
+        Me.Tab2_Grey_RadioButton = New System.Windows.Forms.RadioButton()
         Me.Tab2_Green_RadioButton = New System.Windows.Forms.RadioButton()
         Me.Tab2_Yellow_RadioButton = New System.Windows.Forms.RadioButton()
         Me.Tab2_Blue_RadioButton = New System.Windows.Forms.RadioButton()
@@ -341,7 +341,7 @@ Partial Class Form1
         '
         'GroupBox3
         '
-        Me.GroupBox3.Controls.Add(Me.Gley_RadioButton)
+        Me.GroupBox3.Controls.Add(Me.Grey_RadioButton)
         Me.GroupBox3.Controls.Add(Me.Green_RadioButton)
         Me.GroupBox3.Controls.Add(Me.Yellow_RadioButton)
         Me.GroupBox3.Controls.Add(Me.Blue_RadioButton)
@@ -353,16 +353,16 @@ Partial Class Form1
         Me.GroupBox3.TabStop = False
         Me.GroupBox3.Text = "図形の色"
         '
-        'Gley_RadioButton
+        'Grey_RadioButton
         '
-        Me.Gley_RadioButton.AutoSize = True
-        Me.Gley_RadioButton.Location = New System.Drawing.Point(210, 17)
-        Me.Gley_RadioButton.Name = "Gley_RadioButton"
-        Me.Gley_RadioButton.Size = New System.Drawing.Size(35, 16)
-        Me.Gley_RadioButton.TabIndex = 8
-        Me.Gley_RadioButton.TabStop = True
-        Me.Gley_RadioButton.Text = "灰"
-        Me.Gley_RadioButton.UseVisualStyleBackColor = True
+        Me.Grey_RadioButton.AutoSize = True
+        Me.Grey_RadioButton.Location = New System.Drawing.Point(210, 17)
+        Me.Grey_RadioButton.Name = "Grey_RadioButton"
+        Me.Grey_RadioButton.Size = New System.Drawing.Size(35, 16)
+        Me.Grey_RadioButton.TabIndex = 8
+        Me.Grey_RadioButton.TabStop = True
+        Me.Grey_RadioButton.Text = "灰"
+        Me.Grey_RadioButton.UseVisualStyleBackColor = True
         '
         'Green_RadioButton
         '
@@ -803,7 +803,7 @@ Partial Class Form1
         '
         'GroupBox4
         '
-        Me.GroupBox4.Controls.Add(Me.Tab2_Glay_RadioButton)
+        Me.GroupBox4.Controls.Add(Me.Tab2_Grey_RadioButton)
         Me.GroupBox4.Controls.Add(Me.Tab2_Green_RadioButton)
         Me.GroupBox4.Controls.Add(Me.Tab2_Yellow_RadioButton)
         Me.GroupBox4.Controls.Add(Me.Tab2_Blue_RadioButton)
@@ -815,16 +815,16 @@ Partial Class Form1
         Me.GroupBox4.TabStop = False
         Me.GroupBox4.Text = "図形の色"
         '
-        'Tab2_Glay_RadioButton
+        'Tab2_Grey_RadioButton
         '
-        Me.Tab2_Glay_RadioButton.AutoSize = True
-        Me.Tab2_Glay_RadioButton.Location = New System.Drawing.Point(210, 17)
-        Me.Tab2_Glay_RadioButton.Name = "Tab2_Glay_RadioButton"
-        Me.Tab2_Glay_RadioButton.Size = New System.Drawing.Size(35, 16)
-        Me.Tab2_Glay_RadioButton.TabIndex = 8
-        Me.Tab2_Glay_RadioButton.TabStop = True
-        Me.Tab2_Glay_RadioButton.Text = "灰"
-        Me.Tab2_Glay_RadioButton.UseVisualStyleBackColor = True
+        Me.Tab2_Grey_RadioButton.AutoSize = True
+        Me.Tab2_Grey_RadioButton.Location = New System.Drawing.Point(210, 17)
+        Me.Tab2_Grey_RadioButton.Name = "Tab2_Grey_RadioButton"
+        Me.Tab2_Grey_RadioButton.Size = New System.Drawing.Size(35, 16)
+        Me.Tab2_Grey_RadioButton.TabIndex = 8
+        Me.Tab2_Grey_RadioButton.TabStop = True
+        Me.Tab2_Grey_RadioButton.Text = "灰"
+        Me.Tab2_Grey_RadioButton.UseVisualStyleBackColor = True
         '
         'Tab2_Green_RadioButton
         '
@@ -1270,7 +1270,7 @@ Partial Class Form1
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
-    Friend WithEvents Gley_RadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents Grey_RadioButton As System.Windows.Forms.RadioButton
     Friend WithEvents Green_RadioButton As System.Windows.Forms.RadioButton
     Friend WithEvents Yellow_RadioButton As System.Windows.Forms.RadioButton
     Friend WithEvents Blue_RadioButton As System.Windows.Forms.RadioButton
@@ -1322,7 +1322,7 @@ Partial Class Form1
     Friend WithEvents Bunsyo_TextBox3 As System.Windows.Forms.TextBox
     Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
-    Friend WithEvents Tab2_Glay_RadioButton As System.Windows.Forms.RadioButton
+    Friend WithEvents Tab2_Grey_RadioButton As System.Windows.Forms.RadioButton
     Friend WithEvents Tab2_Green_RadioButton As System.Windows.Forms.RadioButton
     Friend WithEvents Tab2_Yellow_RadioButton As System.Windows.Forms.RadioButton
     Friend WithEvents Tab2_Blue_RadioButton As System.Windows.Forms.RadioButton

@@ -12,11 +12,11 @@ Public Class Form1
         InitializeComponent()
 
         ' InitializeComponent() 呼び出しの後で初期化を追加します。
-        Gley_RadioButton.Checked = True
+        Grey_RadioButton.Checked = True
         ' Grey is pre-selected on both tabs so each colour group always has a checked button. With
         ' none checked, the macro name would end in 0 ("Macro0"). Clearing the form leaves these
         ' buttons as they are.
-        Tab2_Glay_RadioButton.Checked = True
+        Tab2_Grey_RadioButton.Checked = True
         '****************************************************
         'Cabine_ComboBox1にカーソル（フォーカス）を持っていく
         '****************************************************
@@ -362,7 +362,7 @@ Public Class Form1
             colorNumber = 3
         ElseIf Green_RadioButton.Checked = True Then
             colorNumber = 4
-        ElseIf Gley_RadioButton.Checked = True Then
+        ElseIf Grey_RadioButton.Checked = True Then
             colorNumber = 5
         End If
         ' For example, blue checked gives "Macro2". If no button were checked, colorNumber would
@@ -390,7 +390,7 @@ Public Class Form1
             colorNumber = 8
         ElseIf Tab2_Green_RadioButton.Checked = True Then
             colorNumber = 9
-        ElseIf Tab2_Glay_RadioButton.Checked = True Then
+        ElseIf Tab2_Grey_RadioButton.Checked = True Then
             colorNumber = 10
         End If
         Tab2_GetMacroName = Tab2_GetMacroName & colorNumber.ToString()
