@@ -494,7 +494,7 @@ Public Class Form1
         ' Sets retention from the category only while 文書種類 and all three 項目(大) boxes are empty
         ' (lngSum = 0). Any text there leaves retention as it is, so a keyword-derived "永" or a
         ' hand-typed value is not overwritten.
-        Dim strDainrui As String        '大分類項目格納変数
+        Dim strDaibunrui As String      '大分類項目格納変数
         Dim strBunsyo As String         '文書種類項目格納変数
         Dim lngSum As Integer           '項目（大）合計文字数格納
         Dim number As Integer           '年数格納
@@ -502,7 +502,7 @@ Public Class Form1
         Dim word_L2 As String           '項目（大）２項目格納
         Dim word_L3 As String           '項目（大）３項目格納
         '大分類コンボボックスの入力データを格納
-        strDainrui = Daibunrui_ComboBox2.Text
+        strDaibunrui = Daibunrui_ComboBox2.Text
 
         '文書種類、項目(大)１項目～３項目の各項目を格納
         strBunsyo = Bunsyo_TextBox3.Text
@@ -517,13 +517,13 @@ Public Class Form1
         '大分類コンボボックス部分から出力される年数設定
         '************************************************************
         'すべてが空の場合
-        If strDainrui.Length = 0 And lngSum = 0 Then
+        If strDaibunrui.Length = 0 And lngSum = 0 Then
             ' Clearing retention raises its handler, which also clears the disposal year and the 秘
             ' field.
             HozonNen_TextBox18.Text = String.Empty
 
             '「設計」、「総務管理」又は「原価管理」が選ばれた場合
-        ElseIf (strDainrui = "設計" Or strDainrui = "総務管理" Or strDainrui = "原価管理") And lngSum = 0 Then
+        ElseIf (strDaibunrui = "設計" Or strDaibunrui = "総務管理" Or strDaibunrui = "原価管理") And lngSum = 0 Then
 
             ' 設計, 総務管理 and 原価管理 give 10 years. Writing the number raises the retention handler,
             ' which then fills in the disposal year.
@@ -531,7 +531,7 @@ Public Class Form1
             HozonNen_TextBox18.Text = number.ToString()
 
             '「経理管理」が選ばれた場合
-        ElseIf strDainrui = "経理管理" And lngSum = 0 Then
+        ElseIf strDaibunrui = "経理管理" And lngSum = 0 Then
             ' 経理管理 gives 5 years. Any other category text with empty fields matches no branch and
             ' keeps the current retention.
             number = 5
@@ -545,7 +545,7 @@ Public Class Form1
     '*****************************************************************************
     Private Sub Tab2_Daibunrui_Changed()
 
-        Dim strDainrui As String        '大分類項目格納変数
+        Dim strDaibunrui As String      '大分類項目格納変数
         Dim strBunsyo As String         '文書種類項目格納変数
         Dim lngSum As Integer           '項目（大）合計文字数格納
         Dim number As Integer           '年数格納
@@ -553,7 +553,7 @@ Public Class Form1
         Dim word_L2 As String           '項目（大）２項目格納
         Dim word_L3 As String           '項目（大）３項目格納
         '大分類コンボボックスの入力データを格納
-        strDainrui = Tab2_Daibunrui_ComboBox2.Text
+        strDaibunrui = Tab2_Daibunrui_ComboBox2.Text
 
         '文書種類、項目(大)１項目～３項目の各項目を格納
         strBunsyo = Tab2_Bunsyo_TextBox3.Text
@@ -568,18 +568,18 @@ Public Class Form1
         '大分類コンボボックス部分から出力される年数設定
         '************************************************************
         'すべてが空の場合
-        If strDainrui.Length = 0 And lngSum = 0 Then
+        If strDaibunrui.Length = 0 And lngSum = 0 Then
             ' Same rules as Daibunrui_Changed, applied to tab 2's boxes.
             Tab2_HozonNen_TextBox18.Text = String.Empty
 
             '「設計」、「総務管理」「原価管理」が選ばれた場合
-        ElseIf (strDainrui = "設計" Or strDainrui = "総務管理" Or strDainrui = "原価管理") And lngSum = 0 Then
+        ElseIf (strDaibunrui = "設計" Or strDaibunrui = "総務管理" Or strDaibunrui = "原価管理") And lngSum = 0 Then
 
             number = 10
             Tab2_HozonNen_TextBox18.Text = number.ToString()
 
             '「経理管理」が選ばれた場合
-        ElseIf strDainrui = "経理管理" And lngSum = 0 Then
+        ElseIf strDaibunrui = "経理管理" And lngSum = 0 Then
             number = 5
             Tab2_HozonNen_TextBox18.Text = number.ToString()
 
@@ -663,9 +663,9 @@ Public Class Form1
         ' Under the system ANSI code page, GetByteCount equals Length only when every character is
         ' single-byte. Any double-byte character, including a full-width digit, therefore fails
         ' before the loop.
-        Dim Len2 As Integer = System.Text.Encoding.Default.GetByteCount(str)
+        Dim byteCount As Integer = System.Text.Encoding.Default.GetByteCount(str)
 
-        If Len2 = str.Length() Then
+        If byteCount = str.Length() Then
 
             ' An empty string skips the loop and returns False, because checker starts as False.
             For Count = 0 To str.Length() - 1
